@@ -1,0 +1,53 @@
+Partial Class D3351
+  Inherits System.Windows.Forms.Form
+
+  Public WithEvents Label78 As System.Windows.Forms.Label
+  Public WithEvents VCAPUVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents VCAPUVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents VCAPOVBox As System.Windows.Forms.TextBox
+  Public WithEvents Label69 As System.Windows.Forms.Label
+  Public WithEvents Label68 As System.Windows.Forms.Label
+  Public WithEvents VCAPOVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents VCAPOVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents Label46 As System.Windows.Forms.Label
+  Public WithEvents Label42 As System.Windows.Forms.Label
+  Public WithEvents VOUTOVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents VOUTOVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents Label50 As System.Windows.Forms.Label
+  Public WithEvents Label51 As System.Windows.Forms.Label
+  Public WithEvents VOUTOVBox As System.Windows.Forms.TextBox
+  Public WithEvents VOUTUVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents VOUTUVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents Label44 As System.Windows.Forms.Label
+  Public WithEvents Label45 As System.Windows.Forms.Label
+  Public WithEvents VOUTUVBox As System.Windows.Forms.TextBox
+  Public WithEvents Label39 As System.Windows.Forms.Label
+  Public WithEvents IINOCValBox As System.Windows.Forms.TextBox
+  Public WithEvents Label57 As System.Windows.Forms.Label
+  Public WithEvents IINOCReadBox As System.Windows.Forms.TextBox
+  Public WithEvents IINOCWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents Label54 As System.Windows.Forms.Label
+  Public WithEvents Label55 As System.Windows.Forms.Label
+  Public WithEvents IINOCBox As System.Windows.Forms.TextBox
+  Public WithEvents Label67 As System.Windows.Forms.Label
+  Public WithEvents Label40 As System.Windows.Forms.Label
+  Public WithEvents Label41 As System.Windows.Forms.Label
+  Public WithEvents VINOVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents VINOVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents Label48 As System.Windows.Forms.Label
+  Public WithEvents Label52 As System.Windows.Forms.Label
+  Public WithEvents VINOVBox As System.Windows.Forms.TextBox
+  Public WithEvents VINUVReadBox As System.Windows.Forms.TextBox
+  Public WithEvents VINUVWriteBox As System.Windows.Forms.TextBox
+  Public WithEvents Label58 As System.Windows.Forms.Label
+  Public WithEvents Label59 As System.Windows.Forms.Label
+  Public WithEvents VINUVBox As System.Windows.Forms.TextBox
+  Public WithEvents Label71 As System.Windows.Forms.Label
+  Public WithEvents Label21 As System.Windows.Forms.Label
+  Public WithEvents Label20 As System.Windows.Forms.Label
+  Public WithEvents CAlarmWrite As System.Windows.Forms.TextBox
+  Public WithEvents MAlarmWrite As System.Windows.Forms.TextBox
+  Public WithEvents MAlarmRead As System.Windows.Forms.TextBox
+  Public WithEvents Label70 As System.Windows.Forms.Label
+  Public WithEvents AlarmRead As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class D3351
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label141 As System.Windows.Forms.Label
+    Public WithEvents RSNSIval As System.Windows.Forms.TextBox
+    Public WithEvents Label142 As System.Windows.Forms.Label
+    Public WithEvents Label137 As System.Windows.Forms.Label
+    Public WithEvents ICHRGval As System.Windows.Forms.TextBox
+    Public WithEvents Label138 As System.Windows.Forms.Label
+    Public WithEvents Label143 As System.Windows.Forms.Label
+    Public WithEvents RSNSCval As System.Windows.Forms.TextBox
+    Public WithEvents Label144 As System.Windows.Forms.Label
+    Public WithEvents Label131 As System.Windows.Forms.Label
+    Public WithEvents FOSCVal As System.Windows.Forms.TextBox
+    Public WithEvents Label132 As System.Windows.Forms.Label
+    Public WithEvents Label133 As System.Windows.Forms.Label
+    Public WithEvents RTVal As System.Windows.Forms.TextBox
+    Public WithEvents Label134 As System.Windows.Forms.Label
+    Public WithEvents Label139 As System.Windows.Forms.Label
+    Public WithEvents ITSTval As System.Windows.Forms.TextBox
+    Public WithEvents Label140 As System.Windows.Forms.Label
+    Public WithEvents Label145 As System.Windows.Forms.Label
+    Public WithEvents RITSTval As System.Windows.Forms.TextBox
+    Public WithEvents RloLDO1vallabel As System.Windows.Forms.Label
+    Public WithEvents Label129 As System.Windows.Forms.Label
+    Public WithEvents cmdAApply As System.Windows.Forms.Button
+    Public WithEvents cmdACancel As System.Windows.Forms.Button
+    Public WithEvents MonStatRead As System.Windows.Forms.TextBox
+    Public WithEvents Label74 As System.Windows.Forms.Label
+    Public WithEvents MMonRead As System.Windows.Forms.TextBox
+    Public WithEvents MMonWrite As System.Windows.Forms.TextBox
+    Public WithEvents Label75 As System.Windows.Forms.Label
+    Public WithEvents Label76 As System.Windows.Forms.Label
+    Public WithEvents Label88 As System.Windows.Forms.Label
+    Public WithEvents Label84 As System.Windows.Forms.Label
+    Public WithEvents VSHUNTReadBox As System.Windows.Forms.TextBox
+    Public WithEvents VCAPFB_DAC_Write_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label147 As System.Windows.Forms.Label
+    Public WithEvents Label148 As System.Windows.Forms.Label
+    Public WithEvents Label149 As System.Windows.Forms.Label
+    Public WithEvents VSHUNTWriteBox As System.Windows.Forms.TextBox
+    Public WithEvents VCAPFB_DAC_Read_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents VCAPFB_DAC_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents VCAPFB_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents VSHUNTBox As System.Windows.Forms.TextBox
+    Public WithEvents Label150 As System.Windows.Forms.Label
+    Public WithEvents Label127 As System.Windows.Forms.Label
+    Public WithEvents Label128 As System.Windows.Forms.Label
+    Public WithEvents CntlRegWrite As System.Windows.Forms.TextBox
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents CntlRegRead As System.Windows.Forms.TextBox
+    Public WithEvents Label38 As System.Windows.Forms.Label
+End Class

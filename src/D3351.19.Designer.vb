@@ -1,0 +1,50 @@
+Partial Class D3351
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents Label324 As System.Windows.Forms.Label
+    Public WithEvents cap_delta_v_setting_write_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_i_on_setting_write_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label326 As System.Windows.Forms.Label
+    Public WithEvents esr_m3_i_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_i_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label309 As System.Windows.Forms.Label
+    Public WithEvents esr_m3_vc2_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_vc2_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label310 As System.Windows.Forms.Label
+    Public WithEvents esr_m3_vc3_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_vc3_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label312 As System.Windows.Forms.Label
+    Public WithEvents Label315 As System.Windows.Forms.Label
+    Public WithEvents esr_m3_vc4_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_vc4_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_vc1_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m3_vc1_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label317 As System.Windows.Forms.Label
+    Public WithEvents esr_m2_i_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_i_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label297 As System.Windows.Forms.Label
+    Public WithEvents esr_m2_vc2_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_vc2_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label298 As System.Windows.Forms.Label
+    Public WithEvents esr_m2_vc3_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_vc3_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label300 As System.Windows.Forms.Label
+    Public WithEvents Label303 As System.Windows.Forms.Label
+    Public WithEvents esr_m2_vc4_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_vc4_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_vc1_hex_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_m2_vc1_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Label305 As System.Windows.Forms.Label
+    Public WithEvents Cap_Cap4_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Esr_Cap4_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Cap_Cap3_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Esr_Cap3_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Cap_Cap2_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents Esr_Cap2_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents cap_delta_v_setting_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_i_override_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_i_off_setting_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_i_on_setting_TextBox As System.Windows.Forms.TextBox
+    Public WithEvents esr_details_write_Label As System.Windows.Forms.Label
+    Public WithEvents Hot_Swap_Enable_Label As System.Windows.Forms.Label
+End Class
