@@ -5,16 +5,6 @@ Imports System.Math
 Partial Public Class D3351
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Volts per register count for the VIN and VOUT limits. The handlers divide by it to get the
-    ''' count and multiply back for the echo.
-    ''' </summary>
-    Public Const VINVOUTLSB As Double = 219 / 100000
-    ''' <summary>
-    ''' Volts per register count for the VCAP limits, used the same way as VINVOUTLSB.
-    ''' </summary>
-    Public Const VCAPLSB As Double = 146 / 100000
-
     ''' <summary>Code performed at GPIUVBox KeyDown event</summary>
     Private Sub GPIUVBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GPIUVBox.KeyDown
         Dim Value As Double

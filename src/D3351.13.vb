@@ -9,13 +9,6 @@ Partial Public Class D3351
     Inherits System.Windows.Forms.Form
 
 
-    Public Const ZSCAPLSB As Double = 56.0 / 1000000 '56 microamp
-    ''' <summary>
-    ''' ESR code = round(ESR * 64 * divider ratio / RSNSC); with RSNSC 10 and ratio 1, an entry
-    ''' of 100 gives code 640, hex 0280.
-    ''' </summary>
-    Public Const ESRDivider As Double = 64.0 '64 for Rev 1 of PC board and 16 for rev 2 of  board and on
-
     ''' <summary>
     ''' Converts an input-current entry to a DAC code through RSNSI, then shows the value the
     ''' rounded code actually gives in both the mV box and this box.

@@ -191,6 +191,17 @@ Partial Public Class D3351
     End Sub
 
     ''' <summary>
+    ''' Tells whether the board answers: one read of the revision register, with the raw reply
+    ''' logged while Comm_Good_Check is set.
+    ''' </summary>
+    Private Function Is_Comm_Good() As Boolean
+        Dim data As UShort
+        Comm_Good_Check = True
+        Is_Comm_Good = (LTC3351.LTC3351_read_register(&HF50, data) = 0)
+        Comm_Good_Check = False
+    End Function
+
+    ''' <summary>
     ''' Resyncs the write boxes with the read boxes, then resets the highlight colours to LightGray.
     ''' </summary>
     Private Sub Updateknobs()
@@ -483,7 +494,7 @@ Partial Public Class D3351
     ''' ADC_ENABLE_VIN and ADC_ENABLE_BACKUP are not loaded here, so they keep whatever values they
     ''' already hold.
     ''' </summary>
-    Public Sub LoadStoredSelectLevels(ByVal LoadData As LTC3351PersistentData)
+    Public Sub LoadStoredSelectLevels(ByVal LoadData As OBDEREN3351PersistentData)
 
         Try
             CAPScaleSmall = LoadData.CAPScaleSmall
@@ -529,7 +540,7 @@ Partial Public Class D3351
     ''' <summary>
     ''' Restores every resistor value, including RT, from saved data. A value saved as -1 stays -1.
     ''' </summary>
-    Public Sub LoadStoredResistorValues(ByVal LoadData As LTC3351PersistentData)
+    Public Sub LoadStoredResistorValues(ByVal LoadData As OBDEREN3351PersistentData)
         Try
             RupVPFI = LoadData.RupVPFI
             RloVPFI = LoadData.RloVPFI

@@ -301,7 +301,7 @@ Partial Public Class D3351
 
             Dim data As UShort
             Try
-                ReadFailed = OBDEREN3351.OBDEREN3351_read_register(493, data)
+                ReadFailed = LTC3351.LTC3351_read_register(493, data)
                 ' A return of 0 means the read succeeded. Otherwise the count is marked "X" and
                 ' the remaining reads still run.
                 If ReadFailed = 0 Then
@@ -338,46 +338,46 @@ Partial Public Class D3351
                 End If
                 ' ReadFailed is assigned here, not Or-ed, so the result of the count read above
                 ' does not reach the batch failure test.
-                ReadFailed = OBDEREN3351.OBDEREN3351_read_register(4078, data)
+                ReadFailed = LTC3351.LTC3351_read_register(4078, data)
                 SysStatusRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3876, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3876, data)
                 MonStatusRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3875, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3875, data)
                 AlarmRegRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3888, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3888, data)
                 MeasVCAP1Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3889, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3889, data)
                 MeasVCAP2Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3890, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3890, data)
                 MeasVCAP3Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3891, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3891, data)
                 MeasVCAP4Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3877, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3877, data)
                 MeasGPIRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3878, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3878, data)
                 MeasVINRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3879, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3879, data)
                 MeasVCAPRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3880, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3880, data)
                 MeasVOUTRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3883, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3883, data)
                 MeasIINRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3882, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3882, data)
                 MeasICHRGRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3881, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3881, data)
                 MeasDTempRead = data.ToString("X4")
 
                 ' Or-ing the return codes keeps -1 once any read has returned -1, so this one test
@@ -416,7 +416,7 @@ Partial Public Class D3351
                     If LabelActive.Text = "Active Meas (0)" Then 'Active
                         If LabelPending.Text = "Pending Meas (1)" Then 'pending=1
                             Thread.Sleep(50)
-                            ReadFailed = OBDEREN3351.OBDEREN3351_read_register(3876, data)
+                            ReadFailed = LTC3351.LTC3351_read_register(3876, data)
                             MonStatusRead = data.ToString("X4")
                             If ReadFailed = -1 Then
                                 MonStatusRead = NA_TEXT
@@ -428,15 +428,15 @@ Partial Public Class D3351
                         ' Capacitance results are read only once per requested measurement.
                         ' Clearing NewCapMeasRunning stops later polls from reading them again.
                         If (NewCapMeasRunning = True) Then
-                            ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3886, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3886, data)
                             MeasCapRead = data.ToString("X4")
-                            ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3892, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3892, data)
                             CAP_M0_VC1 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3893, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3893, data)
                             CAP_M0_VC2 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3894, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3894, data)
                             CAP_M0_VC3 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3895, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3895, data)
                             CAP_M0_VC4 = data.ToString("X4")
 
                             SetMeasCap()
@@ -448,50 +448,50 @@ Partial Public Class D3351
                     ' requested. The M0 set has no current register, while M1 to M3 each end with
                     ' one.
                     If LabelESRDone.Text = "ESR Done (1)" And NewESRMeasRunning Then
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3887, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3887, data)
                         MeasESRRead = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3924, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3924, data)
                         NEXT_ESR_I = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3896, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3896, data)
                         ESR_M0_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3897, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3897, data)
                         ESR_M0_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3898, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3898, data)
                         ESR_M0_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3899, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3899, data)
                         ESR_M0_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3900, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3900, data)
                         ESR_M1_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3901, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3901, data)
                         ESR_M1_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3902, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3902, data)
                         ESR_M1_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3903, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3903, data)
                         ESR_M1_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3904, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3904, data)
                         ESR_M1_I = data.ToString("X4")
 
 
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3905, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3905, data)
                         ESR_M2_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3906, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3906, data)
                         ESR_M2_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3907, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3907, data)
                         ESR_M2_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3908, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3908, data)
                         ESR_M2_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3909, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3909, data)
                         ESR_M2_I = data.ToString("X4")
 
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3910, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3910, data)
                         ESR_M3_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3911, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3911, data)
                         ESR_M3_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3912, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3912, data)
                         ESR_M3_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3913, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3913, data)
                         ESR_M3_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or OBDEREN3351.OBDEREN3351_read_register(3914, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3914, data)
                         ESR_M3_I = data.ToString("X4")
 
                         SetMeasESR()

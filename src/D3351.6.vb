@@ -96,13 +96,13 @@ Partial Public Class D3351
         Try
             'Get Alarm Reg and display if the SMBAlert is detected
             If Not Linduino Then
-                FTDIsend("MX")
-                FTDIsend("sSC1Rp")
-                FTDIreceive(2) 'just need first two chars from received string
+                DC590B.FTDIsend("MX")
+                DC590B.FTDIsend("sSC1Rp")
+                DC590B.FTDIreceive(2) 'just need first two chars from received string
                 ' Convert.ToByte throws on non-hex text, and the catch handles it. Bit value 8 of
                 ' this byte is the alert flag.
-                Dim D As Byte = Convert.ToByte(Strings.Left(strReadBuffer, 2), 16) 'convert 1st byte from hex to byte.
-                FTDIsend("MI")
+                Dim D As Byte = Convert.ToByte(Strings.Left(DC590B.strReadBuffer, 2), 16) 'convert 1st byte from hex to byte.
+                DC590B.FTDIsend("MI")
                 'update LabelAlarm if bit indicates an Alarm.
                 If (D And 8) Then
                     LabelAlarm.Text = "SMBALERT Detected"

@@ -44,6 +44,7 @@ Public Class Event_Log
         WinUSB_StartDeviceError
         USB_No_Reply
         OBDEREN3335_Comm_Error          ' Data read from the EEPROM was corrupted.
+        SMBus_Activity              ' A read or write on the SMBus.
         ''' <summary>
         ''' This sizes Event_Code_Count, which is indexed by each code's value.
         ''' </summary>
@@ -242,6 +243,7 @@ Public Class Event_Log
     End Sub 'New
 
     Sub Add(ByVal event_code As Event_Code, Optional ByVal listbox_text As String = "", Optional ByVal fileonly_text As String = "")
+        add_record(New Record(event_code, listbox_text, fileonly_text))
     End Sub ' add
 
     Sub Clear()
