@@ -477,7 +477,7 @@ Partial Public Class D3351
 
     End Sub
 
-    Private Sub cap_i_on_setting_TextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cap_i_on_setting_TextBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cap_i_on_setting_TextBox.KeyDown
 
         Try
 
@@ -500,7 +500,7 @@ Partial Public Class D3351
         End Try
 
     End Sub
-    Private Sub cap_i_on_setting_TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cap_i_on_setting_TextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cap_i_on_setting_TextBox.LostFocus
 
         Try
 

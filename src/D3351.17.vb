@@ -114,7 +114,7 @@ Partial Public Class D3351
 
 #Region "Page 03 Calibration Buttons"
 
-    Private Sub cmdBApply_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdBApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBApply.Click
 
         ' All six values are parsed before any register is written, so a bad entry writes nothing.
         ' Fields parsed before the failing one do keep their new values, and Cancel will then show
@@ -190,7 +190,7 @@ Partial Public Class D3351
 
     End Sub
 
-    Private Sub cmdBCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdBCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBCancel.Click
 
         Try
             ' cancel is easy
@@ -229,7 +229,7 @@ Partial Public Class D3351
 
     End Sub
 
-    Private Sub cmdBRestore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdBRestore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdBRestore.Click
 
         Try
 
@@ -253,7 +253,7 @@ Partial Public Class D3351
     ''' This follows the same pattern as the page 03 Apply: parse all values, refresh the dependent
     ''' boxes, write, read back, then reset colours.
     ''' </summary>
-    Private Sub cmdCApply_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdCApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCApply.Click
 
         Try
 
@@ -313,7 +313,7 @@ Partial Public Class D3351
 
     End Sub
 
-    Private Sub cmdCCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdCCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCCancel.Click
 
         Try
             ' Cancel is easy
@@ -346,7 +346,7 @@ Partial Public Class D3351
         End Try
     End Sub
 
-    Private Sub cmdCRestore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdCRestore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCRestore.Click
 
         Try
 
@@ -370,7 +370,7 @@ Partial Public Class D3351
     ''' This box never stays checked. Clearing it raises CheckedChanged once more, and that call
     ''' sets False again with no change, so no further event follows.
     ''' </summary>
-    Private Sub CheckMScheduled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckMScheduled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckMScheduled.CheckedChanged
         ' we always need to clear the checkmark.
         CheckMScheduled.Checked = False
     End Sub

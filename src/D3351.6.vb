@@ -460,7 +460,7 @@ Partial Public Class D3351
             ' below.
             If Not RSNSC = 0 Then next_esr_i = 0.0019549999999999997 / Convert.ToDouble(RSNSC)
 
-            SetDetail(next_esr_i_hex_TextBox, next_esr_i_TextBox, num_caps_int >= 1, NEXT_ESR_I, (ESR_I_OVERRIDE_SCALE / (RSNSC / 1000)), "0.0000")
+            SetDetail(next_esr_i_hex_TextBox, next_esr_i_TextBox, num_caps_int >= 1, Me.NEXT_ESR_I, (ESR_I_OVERRIDE_SCALE / (RSNSC / 1000)), "0.0000")
 
             For i As Integer = 0 To 3
                 SetDetail(esr_m0_hex_textbox_array(i), esr_m0_textbox_array(i), num_caps_int >= i + 1, cell_m0_array(i), 0.0001828, "0.0000")

@@ -57,7 +57,7 @@ Partial Public Class D3351
                 If (Hexval And B01000000) = B01000000 Then
                     mon_cap_precharge_Label.Text = "Precharge (1)"
                     mon_cap_precharge_Label.BackColor = Color.PaleGreen
-                    If msk_mon_reset_CheckBox.BackColor = Color.PaleGreen Then
+                    If msk_mon_cap_precharge_CheckBox.BackColor = Color.PaleGreen Then
                         SMBALERTMonitor = True
                     End If
                 Else
@@ -168,8 +168,8 @@ Partial Public Class D3351
                         ' Both boxes must hold hex text. Anything else throws into
                         ' Handle_Exception, and the remaining low-byte labels keep their previous
                         ' state.
-                        cntlregwrite_int = Convert.ToByte(CntlRegWrite.Text, 16)
-                        cntlregread_int = Convert.ToByte(CntlRegRead.Text, 16)
+                        cntlregwrite_int = Convert.ToByte(Mid(CntlRegWrite.Text, 3, 2), 16)
+                        cntlregread_int = Convert.ToByte(Mid(CntlRegRead.Text, 3, 2), 16)
                         ' Only bit 2 is compared. If the written and read values differ there, the
                         ' write box takes the read value and the control buttons are redrawn from
                         ' it. Differences in other bits leave the write box as it is.
