@@ -161,11 +161,15 @@ Public Class JobTests
     <Fact>
     Public Sub VcapfbAndVshunt_EntriesWriteTheirRegisters()
         Using w As New Window()
+            ' DAC code (0.9 - 0.6375) / 0.0375 = 7; VCAP shows it through the 866k/118k divider
+            w.Enter("VCAPFB_DAC_TextBox", "0.9")
+            Assert.Equal(7, CInt(Window.Reg(&H3)))
+            Assert.Equal("0007", w.Box("VCAPFB_DAC_Read_TextBox").Text)
+            Assert.Equal("7.505", w.Box("VCAPFB_TextBox").Text)
+            ' 2.5 V / 0.0001828 V = 13676
             w.Enter("VSHUNTBox", "2.5")
-            Assert.Equal(Window.Reg(&H5).ToString("X4"), w.Box("VSHUNTReadBox").Text)
-            Assert.NotEqual(0, CInt(Window.Reg(&H5)))
-            w.Enter("VCAPFB_DAC_TextBox", "1.0")
-            Assert.Equal(Window.Reg(&H3).ToString("X4"), w.Box("VCAPFB_DAC_Read_TextBox").Text)
+            Assert.Equal(13676, CInt(Window.Reg(&H5)))
+            Assert.Equal("356C", w.Box("VSHUNTReadBox").Text)
         End Using
     End Sub
 
