@@ -113,6 +113,7 @@ Public Class JobTests
             Window.Reg(&H24) = &H18         ' ESR and CAP done, not active
             Window.Reg(&H2E) = 256          ' stack capacitance samples
             Window.Reg(&H2F) = 64           ' ESR samples
+            Window.Reg(&H54) = &H123        ' next ESR current
             For cell As Integer = 0 To 3
                 Window.Reg(&H34 + cell) = &H3000
             Next
@@ -123,6 +124,7 @@ Public Class JobTests
             Assert.Equal("687.37", w.Box("Cap_Cap1_TextBox").Text)
             ' 64 samples x RSNSC 6 / 64
             Assert.Equal("6.0", w.Box("MESR").Text)
+            Assert.Equal("0123", w.Box("next_esr_i_hex_TextBox").Text)
         End Using
     End Sub
 

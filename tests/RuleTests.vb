@@ -82,6 +82,21 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub MonitorStatus_AlertsThroughEachBitsOwnMaskAndSurvivesAFailedMeasurement()
+        Using w As New Window()
+            w.Check("msk_mon_cap_precharge_CheckBox").Checked = True
+            Window.Reg(&H24) = &H4000       ' precharge
+            w.Click("ReadStatButton")
+            Assert.True(w.Field(Of Boolean)("SMBALERTMonitor"))
+            Window.Reg(&H0) = &H100         ' force ITST on, above the low byte
+            Window.Reg(&H24) = &H30         ' measurement failed, ESR done
+            w.Click("ReadStatButton")
+            Assert.Equal("Meas. Failed (1)", w.Ctl(Of Label)("mon_meas_failed_Label").Text)
+            Assert.Equal("ESR Done (1)", w.Ctl(Of Label)("LabelESRDone").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettingEntry_SnapsAtTheEndAndRejectsOutOfRangeOrText()
         Using w As New Window()
             Dim box As TextBox = w.Box("Adc_Delay_Vin_TextBox")
