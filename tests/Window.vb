@@ -30,8 +30,7 @@ Public Class Window
     End Sub
 
     Public Sub Reopen()
-        Form.Close()
-        Form.Dispose()
+        Dispose()
         Open()
     End Sub
 
