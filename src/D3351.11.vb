@@ -426,6 +426,7 @@ Partial Public Class D3351
                         ' Worked example: 1.0 / 0.0001828 = 5470.46, which rounds to 5470 and is
                         ' shown as 0.9999. Math.Round sends an exact tie to the even code.
                         val_int = Math.Round((val_int / 0.0001828), 0)
+                        val_int = Math.Max(-32768.0, Math.Min(32767.0, val_int))
                         ' val takes the signed code before the 65536 wrap below, so the box shows
                         ' a negative voltage while val_int holds the register bit pattern.
                         ' Swapping these two lines would show the wrapped code as a large positive
@@ -506,6 +507,7 @@ Partial Public Class D3351
                     If ((val >= d_min) And (val <= d_max)) Then
                         val_int = val
                         val_int = Math.Round((val_int / 0.0001828), 0)
+                        val_int = Math.Max(-32768.0, Math.Min(32767.0, val_int))
                         val = val_int
                         If (val_int < 0) Then val_int = 65536 + val_int
                         val = val * 0.0001828
