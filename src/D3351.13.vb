@@ -114,14 +114,14 @@ Partial Public Class D3351
     End Sub
 
     ''' <summary>
-    ''' The entry here is the sense voltage in mV with a fixed range of ±64.977, so no resistor
-    ''' is needed to find the code.
+    ''' The entry here is the sense voltage in mV with the fixed range of the signed 16-bit codes,
+    ''' about ±64.06, so no resistor is needed to find the code.
     ''' </summary>
     Private Sub ICHRGUCBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ICHRGUCBox.KeyDown
         Dim Val2 As Double
         Dim ICHRGUCSet As Double
-        Dim ChrgMin As Double = -64.977
-        Dim ChrgMax As Double = 64.977
+        Dim ChrgMin As Double = -32768 * IINICHRGMult * 1000
+        Dim ChrgMax As Double = 32767 * IINICHRGMult * 1000
 
         Try
             If e.KeyCode = Keys.Enter And InitDone Then
@@ -161,7 +161,7 @@ Partial Public Class D3351
                         End If
 
                     Else
-                        MessageBox.Show("Please enter a number between -64.977 and 64.977mV", "Warning", MessageBoxButtons.OK)
+                        MessageBox.Show("Please enter a number between " & Format(ChrgMin, MIN_VOLTAGE_FORMAT) & " and " & Format(ChrgMax, MIN_VOLTAGE_FORMAT) & "mV", "Warning", MessageBoxButtons.OK)
                         ' An out-of-range entry resets to zero, not to the stored setting, so
                         ' the boxes stay highlighted unless ICHRGUC is zero.
                         ICHRGUCBox.Text = MIN_VOLTAGE_FORMAT
@@ -215,7 +215,7 @@ Partial Public Class D3351
                 MessageBox.Show("RSNC = 0. Please select Change Resistor Value Button and fix", "Warning", MessageBoxButtons.OK)
                 Return
             End If
-            ' This limit uses 63.994, not the 64.977 used by ICHRGUCBox; with RSNSC 10 the
+            ' This limit uses 63.994, not the code range used by ICHRGUCBox; with RSNSC 10 the
             ' limit is 6.3994.
             ICHRGMax = 63.994 / RSNSC
             If e.KeyCode = Keys.Enter And InitDone Then
@@ -599,7 +599,7 @@ Partial Public Class D3351
                             Val2 = Math.Round(Val2, 0)
                             Cap2 = Val2 * RT * LoadMult
                             Cap2 = Cap2 * 10
-                            CAPLOBox.Text = Format(Cap2 * ZSCAPLSB, "0")
+                            CAPLOBox.Text = Format(Cap2 * ZSCAPLSB, "0.00")
                         Else
                             Val2 = Val2 / (RT * LoadMult * ZSCAPLSB)
                             Val2 = Math.Round(Val2, 0)
