@@ -225,8 +225,8 @@ Partial Public Class D3351
             End If
             ' Divider currents are not scaled by 1000, unlike IEXT and IBAL.
             IVCAP = (VCAPMult * VCAPFB) / (RloVCAP + RupVCAP)
-            ' ICAP1 is computed only when the lower CAP1 resistor is fitted.
-            If RloCAP1 > 0 Then
+            ' ICAP1 is computed only when both CAP1 resistors are fitted.
+            If (RloCAP1 > 0) And (RupCAP1 > 0) Then
                 ICAP1 = (VCAPMult * VCAPFB) / (RloCAP1 + RupCAP1)
             Else
                 ICAP1 = 0
