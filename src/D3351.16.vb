@@ -544,7 +544,7 @@ Partial Public Class D3351
                 textbox_hex.Text = data_string
                 'convert to scale
                 data_as_double = CDbl(data_as_int) * scale
-                textbox_units.Text = Format(data_as_double, MIN_VOLTAGE_FORMAT)
+                textbox_units.Text = Format(data_as_double, format_string)
             Else
                 'data not acquired
                 textbox_hex.Text = NA_TEXT
