@@ -286,6 +286,7 @@ Partial Public Class D3351
 
         Catch ex As Exception
             Handle_Exception(ex)
+            WriteSMBusRegister = -1
         End Try
     End Function
 
@@ -375,6 +376,7 @@ Partial Public Class D3351
 
         Catch ex As Exception
             Handle_Exception(ex)
+            Return -1
         End Try
         Return 0
     End Function
