@@ -439,8 +439,10 @@ Partial Public Class D3351
                             ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3895, data)
                             CAP_M0_VC4 = data.ToString("X4")
 
-                            SetMeasCap()
-                            NewCapMeasRunning = False
+                            If ReadFailed = 0 Then
+                                SetMeasCap()
+                                NewCapMeasRunning = False
+                            End If
                         End If
 
                     End If
@@ -494,8 +496,10 @@ Partial Public Class D3351
                         ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3914, data)
                         ESR_M3_I = data.ToString("X4")
 
-                        SetMeasESR()
-                        NewESRMeasRunning = False
+                        If ReadFailed = 0 Then
+                            SetMeasESR()
+                            NewESRMeasRunning = False
+                        End If
                     End If
 
                     ' The per-cell and system readings are shown on every successful poll, unlike
