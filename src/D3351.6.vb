@@ -258,7 +258,7 @@ Partial Public Class D3351
                 temp_str = MeasCapRead
 
                 Dim ri As Double = 0
-                Dim rbal As Double = 0
+                Dim g_bal As Double = 0
                 Dim rsns As Double = 0
                 Dim r_prime As Double
                 Dim r_parallel As Double
@@ -272,11 +272,11 @@ Partial Public Class D3351
                     rsns = 1 / ((RloVCAP + RupVCAP) * 1000)
                     r_prime = (RloCAP1 + RupCAP1) * 0.1 / RloCAP1
                     If RBal > 0 Then
-                        rbal = 1 / RBal
+                        g_bal = 1 / RBal
                         ' The input, sense and balance conductances are added, then inverted, to
                         ' give the total parallel resistance. REXT is folded in after that when it
                         ' is set.
-                        r_parallel = 1 / (ri + rsns + rbal)
+                        r_parallel = 1 / (ri + rsns + g_bal)
                     Else
                         r_parallel = 1 / (ri + rsns)
                     End If
@@ -514,9 +514,9 @@ Partial Public Class D3351
             ' and cell 4 gets 60*2\6 = 20.
             Dim l_delta_v_s As Integer = l_delta_v_c * (num_caps - cell_index + 1) \ (num_caps + 2) 'scale the delta adjustment as appropriate based on the # caps and cell position
             Dim cell_v As Integer = (m2_v + l_delta_v_s) - m3_v
-            ' This is 2*m2_i - 2*m3_i. When m2_i equals m3_i the result is 0 and the function
+            ' This is m1_i + m2_i - 2*m3_i. When the result is 0 the function
             ' returns 0 instead of dividing.
-            Dim cell_i As Integer = (m2_i) + (m2_i) - (2 * m3_i)
+            Dim cell_i As Integer = (m1_i) + (m2_i) - (2 * m3_i)
             If cell_i = 0 Then Return 0
 
             ' The \ operator truncates toward zero, so the ESR count drops its fraction before it
