@@ -1,6 +1,8 @@
 Partial Public Class D3351
     Inherits System.Windows.Forms.Form
 
+    Private DecodingCntlReg As Boolean
+
     Private Sub SetVCAP4()
 
         Dim IntegerVal As Integer
@@ -374,9 +376,10 @@ Partial Public Class D3351
 
         Try
             CntlRegValue = Convert.ToUInt16(Mid$(CntlRegWrite.Text, 1, 4), 16) 'get base 10 value from hex string
+            DecodingCntlReg = True
             ' Setting Checked raises CheckedChanged when the value actually changes. Once InitDone
-            ' is set, the CheckCAPStop and CheckGPIEn handlers can therefore run from inside this
-            ' routine and rebuild CntlRegWrite.
+            ' is set, the CheckCAPStop and CheckGPIEn handlers therefore run from inside this
+            ' routine, but only update their box text while DecodingCntlReg is set.
             If (CntlRegValue And 1) = 1 Then
                 CheckStartCAPESR.Checked = True
                 CheckStartCAPESR.BackColor = Color.PaleGreen
@@ -481,6 +484,7 @@ Partial Public Class D3351
         Catch ex As Exception
             Handle_Exception(ex)
         End Try
+        DecodingCntlReg = False
 
     End Sub
 
@@ -496,6 +500,7 @@ Partial Public Class D3351
                 Else
                     CheckCAPStop.Text = "LO"
                 End If
+                If DecodingCntlReg Then Exit Try
                 ' Must run before the comparison below, because it rebuilds CntlRegWrite from the
                 ' current boxes.
                 Update_CntlReg()
@@ -526,6 +531,7 @@ Partial Public Class D3351
                 Else
                     CheckGPIEn.Text = "OFF"
                 End If
+                If DecodingCntlReg Then Exit Try
                 Update_CntlReg()
                 CheckGPIEn.BackColor = Color.PaleGoldenrod
                 ' With CheckUpdateEN clear, the new value only sits in CntlRegWrite and nothing is
