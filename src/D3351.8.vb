@@ -633,7 +633,7 @@ Partial Public Class D3351
                         parseVoltage = maxcap
                     End If
                     If parseVoltage >= datatemp And parseVoltage <= maxcap Then
-                        WriteBusy = False
+                        WriteBusy = True
                         int_val = parseVoltage
                         ' Example: 1.0 V / 0.0001828 = 5470.6, rounded to 5471. That is shown back
                         ' as 1.0001 and written as "155F".
