@@ -159,7 +159,7 @@ Public Class Event_Log
         Me.listbox = listbox
         Me.clear_button = clear_button
         Me.clear_checkbox = clear_checkbox
-        Dim fsr As StreamReader
+        Dim fsr As StreamReader = Nothing
         For i As Integer = 0 To Event_Code.Num_Event_Codes - 1
             Event_Code_Count(i) = 0
         Next
@@ -199,7 +199,7 @@ Public Class Event_Log
 
                         ' Records created by this class pass False, so only records built with the
                         ' default flag are shown again after a reload.
-                        If record.Reload_Flag Then
+                        If record.Reload_Flag AndAlso record.ListBox_Text <> "" Then
                             Me.listbox.Items.Add(record.Get_ListBox_String())
                             ' The list keeps only the newest 100 entries. For example, adding the
                             ' 101st removes item 0.
@@ -238,6 +238,7 @@ Public Class Event_Log
             ' Any failure while loading, including a line that Date.Parse or Enum.Parse rejects,
             ' ends here. Logging then goes to the listbox only, because add_record skips the file
             ' when filename is empty.
+            If fsr IsNot Nothing Then fsr.Close()
             Me.filename = ""
         End Try
     End Sub 'New
