@@ -37,6 +37,7 @@ Partial Public Class D3351
                         ' 1.0 / 0.0001828 = 5470.46, which rounds to 5470 and is echoed as 0.9999
                         ' (5470 * 0.0001828 = 0.999916).
                         Value = Round(Value / 0.0001828, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         ' G takes the signed count before the 65536 offset below, so the echoed
                         ' voltage keeps its sign. Swapping these two steps would display the
                         ' offset code times the step.
@@ -119,6 +120,7 @@ Partial Public Class D3351
                         ' This uses the same inline step and range as GPIUV, so both handlers must
                         ' change together.
                         Value = Round(Value / 0.0001828, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -568,6 +570,7 @@ Partial Public Class D3351
                         ' which rounds to 5115 (hex 13FB).
                         Value = G / 1000
                         Value = Round(Value / IINICHRGMult, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -591,8 +594,8 @@ Partial Public Class D3351
                         End If
 
 
-                        ' The same four-digit padding applies. Across ±64.977 mV the count runs
-                        ' from -33236 to 33236, so Value stays within 0..65535 after the offset.
+                        ' The same four-digit padding applies. The count is held to -32768..32767,
+                        ' so Value stays within 0..65535 after the offset.
                         If Value > 4095 Then
                             IINOCWriteBox.Text = Hex(Value)
                         ElseIf Value > 255 Then

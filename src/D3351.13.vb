@@ -48,6 +48,7 @@ Partial Public Class D3351
                         ' Math.Round defaults to banker's rounding, so an exact half goes to
                         ' the even code.
                         CodeInt = Math.Round(Val2 / IINICHRGMult, 0)
+                        CodeInt = Math.Max(-32768.0, Math.Min(32767.0, CodeInt))
                         Val2 = CodeInt * IINICHRGMult * 1000
                         IINOCBox.Text = Format(Val2, MIN_VOLTAGE_FORMAT) 'Converts back C code to original value. 
                         ' The current is rebuilt from the rounded mV text, so both boxes agree

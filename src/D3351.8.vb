@@ -638,6 +638,7 @@ Partial Public Class D3351
                         ' Example: 1.0 V / 0.0001828 = 5470.6, rounded to 5471. That is shown back
                         ' as 1.0001 and written as "155F".
                         int_val = Math.Round(int_val / 0.0001828, 0)
+                        int_val = Math.Max(-32768.0, Math.Min(32767.0, int_val))
                         ' parseVoltage keeps the signed code, so the echoed voltage keeps its sign
                         ' after int_val is offset below.
                         parseVoltage = int_val
