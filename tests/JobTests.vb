@@ -117,6 +117,11 @@ Public Class JobTests
             For cell As Integer = 0 To 3
                 Window.Reg(&H34 + cell) = &H3000
             Next
+            Window.Reg(&H3C) = 1000         ' cell 1 volts at M1, M2 and M3, and the M1 and M2 currents
+            Window.Reg(&H41) = 1000
+            Window.Reg(&H46) = 900
+            Window.Reg(&H40) = 300
+            Window.Reg(&H45) = 100
             w.Click("ReadStatButton")
             ' 256 samples x 56 uA x RT 71.5 x (1197 / RITST 35.7) / 0.2 V = 171.84 F for the stack,
             ' four times that for each of four equal cells
@@ -125,6 +130,9 @@ Public Class JobTests
             ' 64 samples x RSNSC 6 / 64
             Assert.Equal("6.0", w.Box("MESR").Text)
             Assert.Equal("0123", w.Box("next_esr_i_hex_TextBox").Text)
+            Assert.Equal("0.1828", w.Box("esr_m1_vc1_TextBox").Text)
+            ' 11840 x (M2 - M3 volts 100) \ (M1 + M2 - 2 x M3 currents 400) x RSNSC 6 / 64
+            Assert.Equal("277.500", w.Box("Esr_Cap1_TextBox").Text)
         End Using
     End Sub
 
@@ -152,6 +160,9 @@ Public Class JobTests
             Assert.Equal(&H1567, CInt(Window.Reg(&HC)))
             Assert.Equal(&H8EB, CInt(Window.Reg(&H11)))
             Assert.Equal("1567", w.Box("VINUVReadBox").Text)
+            ' 6 V is past the largest code, 32767 x 0.0001828 V, and takes that code
+            w.Enter("CAPUVBox", "6")
+            Assert.Equal("7FFF", w.Box("CAPUVWriteBox").Text)
             w.Box("VINUVBox").Text = "3"
             w.Click("cmdACancel")
             Assert.Equal("11.9990", w.Box("VINUVBox").Text)

@@ -124,6 +124,7 @@ Public Class RuleTests
         list = New ListBox()
         log = New Event_Log(file, list, clear, clearOnLaunch)
         Assert.Contains(list.Items.Cast(Of String)(), Function(item) item.EndsWith(": first run"))
+        Assert.DoesNotContain(list.Items.Cast(Of String)(), Function(item) item.EndsWith(": "))
         clearOnLaunch.Checked = True
         log.Add(Event_Log.Event_Code.Message, "second run")
         list = New ListBox()
