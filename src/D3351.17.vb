@@ -144,21 +144,21 @@ Partial Public Class D3351
 
             ' write the changed bits to the OBDEREN3351
             ' ** for each bit that has changed on each register write to corresponding textbox.. see below
-            WriteRegisterTextBox(&HF06, ADC_Enable_Vin_Write_TextBox)
-            WriteRegisterTextBox(&HF07, ADC_Enable_Bup_Write_TextBox)
-            WriteRegisterTextBox(&HF08, adc_delay_vin_Write_TextBox)
-            WriteRegisterTextBox(&HF09, adc_delay_backup_Write_TextBox)
-            WriteRegisterTextBox(&HF1F, Min_Voltage_Vcap_Write_TextBox)
-            WriteRegisterTextBox(&HF20, Min_Voltage_Vout_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_ADC_VIN_CH_EN_REG, ADC_Enable_Vin_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_ADC_BACKUP_CH_EN_REG, ADC_Enable_Bup_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_ADC_WAIT_VIN_REG, adc_delay_vin_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_ADC_WAIT_BACKUP_REG, adc_delay_backup_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_MIN_BOOST_CAP_VOLTAGE_REG, Min_Voltage_Vcap_Write_TextBox)
+            WriteRegisterTextBox(LTC3351_MIN_VOUT_HS_DISABLE_REG, Min_Voltage_Vout_Write_TextBox)
 
             ' read back from all OBDEREN3351 registers associated with these settings
             ' ** use corresponding read textbox for each register read
-            ReadRegisterTextBox(&HF06, ADC_Enable_Vin_Read_TextBox)
-            ReadRegisterTextBox(&HF07, ADC_Enable_Bup_Read_TextBox)
-            ReadRegisterTextBox(&HF08, adc_delay_vin_Read_TextBox)
-            ReadRegisterTextBox(&HF09, adc_delay_backup_Read_TextBox)
-            ReadRegisterTextBox(&HF1F, Min_Voltage_Vcap_Read_TextBox)
-            ReadRegisterTextBox(&HF20, Min_Voltage_Vout_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_VIN_CH_EN_REG, ADC_Enable_Vin_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_BACKUP_CH_EN_REG, ADC_Enable_Bup_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_VIN_REG, adc_delay_vin_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_BACKUP_REG, adc_delay_backup_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_MIN_BOOST_CAP_VOLTAGE_REG, Min_Voltage_Vcap_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_MIN_VOUT_HS_DISABLE_REG, Min_Voltage_Vout_Read_TextBox)
 
             ' Colours reset only after every write and read returns normally. After an exception
             ' the edited colouring stays.
@@ -274,19 +274,19 @@ Partial Public Class D3351
 
             ' write the changed bits to the OBDEREN3351
             ' ** for each bit that has changed on each register write to corresponding textbox.. see below
-            WriteRegisterTextBox(&HF1E, cap_delta_v_setting_write_hex_TextBox)
-            WriteRegisterTextBox(&HF1A, esr_i_on_setting_write_hex_TextBox)
-            WriteRegisterTextBox(&HF1B, esr_i_off_setting_write_hex_TextBox)
-            WriteRegisterTextBox(&HF1C, esr_i_override_write_hex_TextBox)
-            WriteRegisterTextBox(&HF1D, cap_i_on_setting_write_hex_TextBox)
+            WriteRegisterTextBox(LTC3351_CAP_DELTA_V_SETTING_REG, cap_delta_v_setting_write_hex_TextBox)
+            WriteRegisterTextBox(LTC3351_ESR_I_ON_SETTLING_REG, esr_i_on_setting_write_hex_TextBox)
+            WriteRegisterTextBox(LTC3351_ESR_I_OFF_SETTLING_REG, esr_i_off_setting_write_hex_TextBox)
+            WriteRegisterTextBox(LTC3351_ESR_I_OVERRIDE_REG, esr_i_override_write_hex_TextBox)
+            WriteRegisterTextBox(LTC3351_CAP_I_ON_SETTLING_REG, cap_i_on_setting_write_hex_TextBox)
 
             ' read back from all OBDEREN3351 registers associated with these settings
             ' ** use corresponding read textbox for each register read
-            ReadRegisterTextBox(&HF1E, cap_delta_v_setting_read_hex_TextBox)
-            ReadRegisterTextBox(&HF1A, esr_i_on_setting_read_hex_TextBox)
-            ReadRegisterTextBox(&HF1B, esr_i_off_setting_read_hex_TextBox)
-            ReadRegisterTextBox(&HF1C, esr_i_override_read_hex_TextBox)
-            ReadRegisterTextBox(&HF1D, cap_i_on_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_CAP_DELTA_V_SETTING_REG, cap_delta_v_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_ON_SETTLING_REG, esr_i_on_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_OFF_SETTLING_REG, esr_i_off_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_OVERRIDE_REG, esr_i_override_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_CAP_I_ON_SETTLING_REG, cap_i_on_setting_read_hex_TextBox)
 
             ' This is reached only if every write and read returns normally.
             RestoreCapESRSettingColors()

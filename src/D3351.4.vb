@@ -46,23 +46,23 @@ Partial Public Class D3351
 
             ' Each read fills its box with four hex digits. On a failed read it leaves the box
             ' empty, and any later hex parse of that box throws.
-            ReadRegisterTextBox(&HF50, LTC3351_Rev_TextBox)
-            ReadRegisterTextBox(&HF00, CntlRegRead)
+            ReadRegisterTextBox(LTC3351_REV_REG, LTC3351_Rev_TextBox)
+            ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
 
             ReadRegisterTextBox(ADC_ENABLE_VIN_def, MMonRead)
-            ReadRegisterTextBox(&HF01, MAlarmRead)
-            ReadRegisterTextBox(&HF06, ADC_Enable_Vin_Read_TextBox)
-            ReadRegisterTextBox(&HF07, ADC_Enable_Bup_Read_TextBox)
-            ReadRegisterTextBox(&HF08, adc_delay_vin_Read_TextBox)
-            ReadRegisterTextBox(&HF09, adc_delay_backup_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
+            ReadRegisterTextBox(LTC3351_ADC_VIN_CH_EN_REG, ADC_Enable_Vin_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_BACKUP_CH_EN_REG, ADC_Enable_Bup_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_VIN_REG, adc_delay_vin_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_BACKUP_REG, adc_delay_backup_Read_TextBox)
 
-            ReadRegisterTextBox(&HF1F, Min_Voltage_Vcap_Read_TextBox)     'read 
-            ReadRegisterTextBox(&HF20, Min_Voltage_Vout_Read_TextBox)    'read
-            ReadRegisterTextBox(&HF1E, cap_delta_v_setting_read_hex_TextBox)        'read 
-            ReadRegisterTextBox(&HF1A, esr_i_on_setting_read_hex_TextBox)        'read 
-            ReadRegisterTextBox(&HF1B, esr_i_off_setting_read_hex_TextBox)        'read 
-            ReadRegisterTextBox(&HF1C, esr_i_override_read_hex_TextBox)        'read 
-            ReadRegisterTextBox(&HF1D, cap_i_on_setting_read_hex_TextBox)  'read 
+            ReadRegisterTextBox(LTC3351_MIN_BOOST_CAP_VOLTAGE_REG, Min_Voltage_Vcap_Read_TextBox)     'read 
+            ReadRegisterTextBox(LTC3351_MIN_VOUT_HS_DISABLE_REG, Min_Voltage_Vout_Read_TextBox)    'read
+            ReadRegisterTextBox(LTC3351_CAP_DELTA_V_SETTING_REG, cap_delta_v_setting_read_hex_TextBox)        'read 
+            ReadRegisterTextBox(LTC3351_ESR_I_ON_SETTLING_REG, esr_i_on_setting_read_hex_TextBox)        'read 
+            ReadRegisterTextBox(LTC3351_ESR_I_OFF_SETTLING_REG, esr_i_off_setting_read_hex_TextBox)        'read 
+            ReadRegisterTextBox(LTC3351_ESR_I_OVERRIDE_REG, esr_i_override_read_hex_TextBox)        'read 
+            ReadRegisterTextBox(LTC3351_CAP_I_ON_SETTLING_REG, cap_i_on_setting_read_hex_TextBox)  'read 
 
             ' The handler is called directly because CheckedChanged fires only when the value
             ' actually changes. This way the scale is applied even when Checked already equals
@@ -165,7 +165,7 @@ Partial Public Class D3351
                     End If
                     ReadStatButton_Click(Me.ReadStatButton, New System.EventArgs())
                     If CheckUpdateEN.Checked Then
-                        ReadRegisterTextBox(&HF00, CntlRegRead)
+                        ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
 
                         ' If the read above failed, CntlRegRead is empty and this conversion
                         ' throws. The Catch below then handles it.
@@ -197,7 +197,7 @@ Partial Public Class D3351
     Private Function Is_Comm_Good() As Boolean
         Dim data As UShort
         Comm_Good_Check = True
-        Is_Comm_Good = (LTC3351.LTC3351_read_register(&HF50, data) = 0)
+        Is_Comm_Good = (LTC3351.LTC3351_read_register(LTC3351_REV_REG, data) = 0)
         Comm_Good_Check = False
     End Function
 

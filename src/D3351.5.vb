@@ -50,7 +50,7 @@ Partial Public Class D3351
             ' goes back to grey only after its read returns, so a box whose read throws stays
             ' pending.
             If MAlarmRead.BackColor = Color.PaleGoldenrod Then
-                ReadRegisterTextBox(3841, MAlarmRead)
+                ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
                 MAlarmRead.BackColor = Color.LightGray
             End If
             If MMonRead.BackColor = Color.PaleGoldenrod Then
@@ -59,7 +59,7 @@ Partial Public Class D3351
             End If
 
             If CntlRegRead.BackColor = Color.PaleGoldenrod Then
-                ReadRegisterTextBox(3840, CntlRegRead)
+                ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
                 CntlRegRead.BackColor = Color.LightGray
             End If
         Catch ex As Exception
@@ -77,16 +77,16 @@ Partial Public Class D3351
             WriteBusy = True
             Try
                 If CAlarmWrite.BackColor = Color.PaleGoldenrod Then
-                    WriteRegisterTextBox(3875, CAlarmWrite)
+                    WriteRegisterTextBox(LTC3351_ALARM_REG, CAlarmWrite)
                 End If
                 If MAlarmWrite.BackColor = Color.PaleGoldenrod Then
-                    WriteRegisterTextBox(3841, MAlarmWrite)
+                    WriteRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmWrite)
                 End If
                 If MMonWrite.BackColor = Color.PaleGoldenrod Then
                     WriteRegisterTextBox(ADC_ENABLE_VIN_def, MMonWrite)
                 End If
                 If CntlRegWrite.BackColor = Color.PaleGoldenrod Then
-                    WriteRegisterTextBox(3840, CntlRegWrite)
+                    WriteRegisterTextBox(LTC3351_CTL_REG, CntlRegWrite)
                 End If
                 ' Pending flags are cleared only after all four writes have been issued, so a
                 ' write that throws leaves every write box gold for the next attempt.
@@ -160,7 +160,7 @@ Partial Public Class D3351
         ReadBusy = True
 
         Try
-            ReadRegisterTextBox(3841, MAlarmRead)
+            ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
             ' The first alarm read acts as a probe. An empty or "X" result means the board did not
             ' answer, so the boxes below are set to NA_TEXT and no further reads are attempted.
             If MAlarmRead.Text = "" Or MAlarmRead.Text = "X" Then
@@ -189,44 +189,44 @@ Partial Public Class D3351
                 ReadBusy = False
                 Exit Sub
             End If
-            ReadRegisterTextBox(3841, MAlarmRead)
+            ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
             ReadRegisterTextBox(ADC_ENABLE_VIN_def, MMonRead)
-            ReadRegisterTextBox(3840, CntlRegRead)
-            ReadRegisterTextBox(771, VCAPFB_DAC_Read_TextBox)
-            ReadRegisterTextBox(3845, VSHUNTReadBox)
+            ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
+            ReadRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_VSHUNT_REG, VSHUNTReadBox)
 
 
-            ReadRegisterTextBox(3852, VINUVReadBox)
-            ReadRegisterTextBox(3853, VINOVReadBox)
-            ReadRegisterTextBox(3856, VOUTUVReadBox)
-            ReadRegisterTextBox(3857, VOUTOVReadBox)
-            ReadRegisterTextBox(3861, IINOCReadBox)
-            ReadRegisterTextBox(3860, ICHRGUCReadBox)
-            ReadRegisterTextBox(3854, VCAPUVReadBox)
-            ReadRegisterTextBox(3855, VCAPOVReadBox)
-            ReadRegisterTextBox(3865, ESRHIReadBox)
-            ReadRegisterTextBox(3864, CAPLOReadBox)
-            ReadRegisterTextBox(3862, CAPUVReadBox)
-            ReadRegisterTextBox(3863, CAPOVReadBox)
-            ReadRegisterTextBox(3850, GPIUVReadBox)
-            ReadRegisterTextBox(3851, GPIOVReadBox)
-            ReadRegisterTextBox(3858, DTempColdReadBox)
-            ReadRegisterTextBox(3859, DTempHotReadBox)
+            ReadRegisterTextBox(LTC3351_VIN_UV_LVL_REG, VINUVReadBox)
+            ReadRegisterTextBox(LTC3351_VIN_OV_LVL_REG, VINOVReadBox)
+            ReadRegisterTextBox(LTC3351_VOUT_UV_LVL_REG, VOUTUVReadBox)
+            ReadRegisterTextBox(LTC3351_VOUT_OV_LVL_REG, VOUTOVReadBox)
+            ReadRegisterTextBox(LTC3351_IIN_OC_LVL_REG, IINOCReadBox)
+            ReadRegisterTextBox(LTC3351_ICHG_UC_LVL_REG, ICHRGUCReadBox)
+            ReadRegisterTextBox(LTC3351_VCAP_UV_LVL_REG, VCAPUVReadBox)
+            ReadRegisterTextBox(LTC3351_VCAP_OV_LVL_REG, VCAPOVReadBox)
+            ReadRegisterTextBox(LTC3351_ESR_HI_LVL_REG, ESRHIReadBox)
+            ReadRegisterTextBox(LTC3351_CAP_LO_LVL_REG, CAPLOReadBox)
+            ReadRegisterTextBox(LTC3351_CAP_UV_LVL_REG, CAPUVReadBox)
+            ReadRegisterTextBox(LTC3351_CAP_OV_LVL_REG, CAPOVReadBox)
+            ReadRegisterTextBox(LTC3351_GPI_UV_LVL_REG, GPIUVReadBox)
+            ReadRegisterTextBox(LTC3351_GPI_OV_LVL_REG, GPIOVReadBox)
+            ReadRegisterTextBox(LTC3351_DTEMP_COLD_LVL_REG, DTempColdReadBox)
+            ReadRegisterTextBox(LTC3351_DTEMP_HOT_LVL_REG, DTempHotReadBox)
 
             ' The delay, minimum-voltage, ESR and capacitance setting boxes are not cleared in the
             ' no-answer path above and keep their last text there.
-            ReadRegisterTextBox(3848, adc_delay_vin_Read_TextBox)
-            ReadRegisterTextBox(3849, adc_delay_backup_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_VIN_REG, adc_delay_vin_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_ADC_WAIT_BACKUP_REG, adc_delay_backup_Read_TextBox)
 
-            ReadRegisterTextBox(3871, Min_Voltage_Vcap_Read_TextBox)
-            ReadRegisterTextBox(3872, Min_Voltage_Vout_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_MIN_BOOST_CAP_VOLTAGE_REG, Min_Voltage_Vcap_Read_TextBox)
+            ReadRegisterTextBox(LTC3351_MIN_VOUT_HS_DISABLE_REG, Min_Voltage_Vout_Read_TextBox)
 
-            ReadRegisterTextBox(3866, esr_i_on_setting_read_hex_TextBox)
-            ReadRegisterTextBox(3867, esr_i_off_setting_read_hex_TextBox)
-            ReadRegisterTextBox(3868, esr_i_override_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_ON_SETTLING_REG, esr_i_on_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_OFF_SETTLING_REG, esr_i_off_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_ESR_I_OVERRIDE_REG, esr_i_override_read_hex_TextBox)
 
-            ReadRegisterTextBox(3870, cap_delta_v_setting_read_hex_TextBox)
-            ReadRegisterTextBox(3869, cap_i_on_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_CAP_DELTA_V_SETTING_REG, cap_delta_v_setting_read_hex_TextBox)
+            ReadRegisterTextBox(LTC3351_CAP_I_ON_SETTLING_REG, cap_i_on_setting_read_hex_TextBox)
 
             ' The status read runs last, so one click also refreshes the status and measurement
             ' display.
@@ -301,7 +301,7 @@ Partial Public Class D3351
 
             Dim data As UShort
             Try
-                ReadFailed = LTC3351.LTC3351_read_register(493, data)
+                ReadFailed = LTC3351.LTC3351_read_register(LTC3351_NUM_CAPS, data)
                 ' A return of 0 means the read succeeded. Otherwise the count is marked "X" and
                 ' the remaining reads still run.
                 If ReadFailed = 0 Then
@@ -338,46 +338,46 @@ Partial Public Class D3351
                 End If
                 ' ReadFailed is assigned here, not Or-ed, so the result of the count read above
                 ' does not reach the batch failure test.
-                ReadFailed = LTC3351.LTC3351_read_register(4078, data)
+                ReadFailed = LTC3351.LTC3351_read_register(LTC3351_SYS_STATUS, data)
                 SysStatusRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3876, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MONITOR_STATUS_REG, data)
                 MonStatusRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3875, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ALARM_REG, data)
                 AlarmRegRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3888, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VCAP1_REG, data)
                 MeasVCAP1Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3889, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VCAP2_REG, data)
                 MeasVCAP2Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3890, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VCAP3_REG, data)
                 MeasVCAP3Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3891, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VCAP4_REG, data)
                 MeasVCAP4Read = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3877, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_GPI_REG, data)
                 MeasGPIRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3878, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VIN_REG, data)
                 MeasVINRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3879, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VCAP_REG, data)
                 MeasVCAPRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3880, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_VOUT_REG, data)
                 MeasVOUTRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3883, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_IIN_REG, data)
                 MeasIINRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3882, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_ICHG_REG, data)
                 MeasICHRGRead = data.ToString("X4")
 
-                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3881, data)
+                ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_DTEMP_REG, data)
                 MeasDTempRead = data.ToString("X4")
 
                 ' Or-ing the return codes keeps -1 once any read has returned -1, so this one test
@@ -416,7 +416,7 @@ Partial Public Class D3351
                     If LabelActive.Text = "Active Meas (0)" Then 'Active
                         If LabelPending.Text = "Pending Meas (1)" Then 'pending=1
                             Thread.Sleep(50)
-                            ReadFailed = LTC3351.LTC3351_read_register(3876, data)
+                            ReadFailed = LTC3351.LTC3351_read_register(LTC3351_MONITOR_STATUS_REG, data)
                             MonStatusRead = data.ToString("X4")
                             If ReadFailed = -1 Then
                                 MonStatusRead = NA_TEXT
@@ -428,15 +428,15 @@ Partial Public Class D3351
                         ' Capacitance results are read only once per requested measurement.
                         ' Clearing NewCapMeasRunning stops later polls from reading them again.
                         If (NewCapMeasRunning = True) Then
-                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3886, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_CAP_REG, data)
                             MeasCapRead = data.ToString("X4")
-                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3892, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_CAP_M0_VC1_REG, data)
                             CAP_M0_VC1 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3893, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_CAP_M0_VC2_REG, data)
                             CAP_M0_VC2 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3894, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_CAP_M0_VC3_REG, data)
                             CAP_M0_VC3 = data.ToString("X4")
-                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3895, data)
+                            ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_CAP_M0_VC4_REG, data)
                             CAP_M0_VC4 = data.ToString("X4")
 
                             If ReadFailed = 0 Then
@@ -450,50 +450,50 @@ Partial Public Class D3351
                     ' requested. The M0 set has no current register, while M1 to M3 each end with
                     ' one.
                     If LabelESRDone.Text = "ESR Done (1)" And NewESRMeasRunning Then
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3887, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_MEAS_ESR_REG, data)
                         MeasESRRead = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3924, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_NEXT_ESR_I, data)
                         NEXT_ESR_I = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3896, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M0_VC1_REG, data)
                         ESR_M0_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3897, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M0_VC2_REG, data)
                         ESR_M0_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3898, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M0_VC3_REG, data)
                         ESR_M0_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3899, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M0_VC4_REG, data)
                         ESR_M0_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3900, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M1_VC1_REG, data)
                         ESR_M1_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3901, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M1_VC2_REG, data)
                         ESR_M1_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3902, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M1_VC3_REG, data)
                         ESR_M1_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3903, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M1_VC4_REG, data)
                         ESR_M1_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3904, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M1_I_REG, data)
                         ESR_M1_I = data.ToString("X4")
 
 
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3905, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M2_VC1_REG, data)
                         ESR_M2_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3906, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M2_VC2_REG, data)
                         ESR_M2_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3907, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M2_VC3_REG, data)
                         ESR_M2_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3908, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M2_VC4_REG, data)
                         ESR_M2_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3909, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M2_I_REG, data)
                         ESR_M2_I = data.ToString("X4")
 
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3910, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M3_VC1_REG, data)
                         ESR_M3_VC1 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3911, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M3_VC2_REG, data)
                         ESR_M3_VC2 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3912, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M3_VC3_REG, data)
                         ESR_M3_VC3 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3913, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M3_VC4_REG, data)
                         ESR_M3_VC4 = data.ToString("X4")
-                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(3914, data)
+                        ReadFailed = ReadFailed Or LTC3351.LTC3351_read_register(LTC3351_ESR_M3_I_REG, data)
                         ESR_M3_I = data.ToString("X4")
 
                         If ReadFailed = 0 Then

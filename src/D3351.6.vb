@@ -192,7 +192,7 @@ Partial Public Class D3351
 
             'clear cap and esr fields in case they are invalid
             Update_CntlReg()
-            WriteRegisterTextBox(&HF00, CntlRegWrite)
+            WriteRegisterTextBox(LTC3351_CTL_REG, CntlRegWrite)
             clear_cap_esr()
 
 

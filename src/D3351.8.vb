@@ -491,8 +491,8 @@ Partial Public Class D3351
                         ' For text from 0.6 to 1.21 V the code is 0 to 15, a single hex digit, so
                         ' this gives four characters, e.g. 7 -> "0007".
                         VCAPFB_DAC_Write_TextBox.Text = "000" & Hex(vcapfb_int)
-                        WriteRegisterTextBox(&H303, VCAPFB_DAC_Write_TextBox)
-                        ReadRegisterTextBox(&H303, VCAPFB_DAC_Read_TextBox)
+                        WriteRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Write_TextBox)
+                        ReadRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Read_TextBox)
                         WriteBusy = False
                         ' Runs only after the write and read-back, so it sees the new VCAPFB.
                         CalculateITST()
@@ -572,8 +572,8 @@ Partial Public Class D3351
                         parseVoltage = VCAPMult * parseVoltage
                         VCAPFB_TextBox.Text = Format(parseVoltage, MIN_VOLTAGE_FORMAT)
                         VCAPFB_DAC_Write_TextBox.Text = "000" & Hex(vcapfb_int)
-                        WriteRegisterTextBox(&H303, VCAPFB_DAC_Write_TextBox)
-                        ReadRegisterTextBox(&H303, VCAPFB_DAC_Read_TextBox)
+                        WriteRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Write_TextBox)
+                        ReadRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Read_TextBox)
                         WriteBusy = False
                         CalculateITST()
                     Else
@@ -660,8 +660,8 @@ Partial Public Class D3351
                         Else
                             VSHUNTWriteBox.Text = "000" & Hex(int_val)
                         End If
-                        WriteRegisterTextBox(&HF05, VSHUNTWriteBox)
-                        ReadRegisterTextBox(&HF05, VSHUNTReadBox)
+                        WriteRegisterTextBox(LTC3351_VSHUNT_REG, VSHUNTWriteBox)
+                        ReadRegisterTextBox(LTC3351_VSHUNT_REG, VSHUNTReadBox)
                         WriteBusy = False
                     Else
                         MessageBox.Show("Please enter a number between 0 and 6.0127 or 0 to disable", "Warning", MessageBoxButtons.OK)

@@ -35,7 +35,7 @@ Partial Public Class D3351
                 ' the current boxes before it is sent.
                 Update_CntlReg()
                 ' The text in CntlRegWrite is written with &HF00 as the target.
-                WriteRegisterTextBox(&HF00, CntlRegWrite)
+                WriteRegisterTextBox(LTC3351_CTL_REG, CntlRegWrite)
                 Thread.Sleep(500)
                 ' The readback runs only after the pause, so a slow adapter or chip does not leave
                 ' an old value in CntlRegRead.
