@@ -49,7 +49,7 @@ Partial Public Class D3351
             ReadRegisterTextBox(LTC3351_REV_REG, LTC3351_Rev_TextBox)
             ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
 
-            ReadRegisterTextBox(ADC_ENABLE_VIN_def, MMonRead)
+            ReadRegisterTextBox(LTC3351_MONITOR_STATUS_MASK_REG, MMonRead)
             ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
             ReadRegisterTextBox(LTC3351_ADC_VIN_CH_EN_REG, ADC_Enable_Vin_Read_TextBox)
             ReadRegisterTextBox(LTC3351_ADC_BACKUP_CH_EN_REG, ADC_Enable_Bup_Read_TextBox)

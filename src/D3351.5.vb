@@ -54,7 +54,7 @@ Partial Public Class D3351
                 MAlarmRead.BackColor = Color.LightGray
             End If
             If MMonRead.BackColor = Color.PaleGoldenrod Then
-                ReadRegisterTextBox(ADC_ENABLE_VIN_def, MMonRead)
+                ReadRegisterTextBox(LTC3351_MONITOR_STATUS_MASK_REG, MMonRead)
                 MMonRead.BackColor = Color.LightGray
             End If
 
@@ -83,7 +83,7 @@ Partial Public Class D3351
                     WriteRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmWrite)
                 End If
                 If MMonWrite.BackColor = Color.PaleGoldenrod Then
-                    WriteRegisterTextBox(ADC_ENABLE_VIN_def, MMonWrite)
+                    WriteRegisterTextBox(LTC3351_MONITOR_STATUS_MASK_REG, MMonWrite)
                 End If
                 If CntlRegWrite.BackColor = Color.PaleGoldenrod Then
                     WriteRegisterTextBox(LTC3351_CTL_REG, CntlRegWrite)
@@ -190,7 +190,7 @@ Partial Public Class D3351
                 Exit Sub
             End If
             ReadRegisterTextBox(LTC3351_ALARM_MASK_REG, MAlarmRead)
-            ReadRegisterTextBox(ADC_ENABLE_VIN_def, MMonRead)
+            ReadRegisterTextBox(LTC3351_MONITOR_STATUS_MASK_REG, MMonRead)
             ReadRegisterTextBox(LTC3351_CTL_REG, CntlRegRead)
             ReadRegisterTextBox(LTC3351_VCAPFB_DAC, VCAPFB_DAC_Read_TextBox)
             ReadRegisterTextBox(LTC3351_VSHUNT_REG, VSHUNTReadBox)
