@@ -171,7 +171,7 @@ Partial Public Class D3351
                         ' throws. The Catch below then handles it.
                         readval = Convert.ToUInt16(CntlRegRead.Text, 16)
                         writeval = Convert.ToUInt16(CntlRegWrite.Text, 16)
-                        andmask = &H20S
+                        andmask = ctl_hotswap_disable
                         ' Bit 5 (&H20) is taken from the value just read, and all other bits keep
                         ' the pending write value. Example: write 0001 and read 0020 give 0021.
                         writeval = CType(writeval And (Not andmask) Or (readval And andmask), UInt16)

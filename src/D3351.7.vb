@@ -319,37 +319,37 @@ Partial Public Class D3351
             ' swap, 6 boost, 7 charger, 8 force ITST, 9 measure method, 10 balancer. This must
             ' match UpdateCntlRegButtons.
             If CheckStartCAPESR.Checked Then
-                CntlRegValue += 1
+                CntlRegValue += strt_capesr
             End If
             If CheckGPIEn.Checked Then
-                CntlRegValue += 2
+                CntlRegValue += GPI_en
             End If
             If CheckCAPStop.Checked Then
-                CntlRegValue += 4
+                CntlRegValue += cap_meas_stop
             End If
             If CheckCAPScale.Checked Then
-                CntlRegValue += 8
+                CntlRegValue += cap_scale_small
             End If
             If Shunt_Disable_CheckBox.Checked Then
-                CntlRegValue += 16
+                CntlRegValue += ctl_disable_shunt
             End If
             If Hot_Swap_Disable_CheckBox.Checked Then
-                CntlRegValue += 32
+                CntlRegValue += ctl_hotswap_disable
             End If
             If Boost_Disable_CheckBox.Checked Then
-                CntlRegValue += 64
+                CntlRegValue += ctl_force_boost_off
             End If
             If Charger_Disable_CheckBox.Checked Then
-                CntlRegValue += 128
+                CntlRegValue += ctl_force_charger_off
             End If
             If Force_ITST_CheckBox.Checked Then
-                CntlRegValue += 256
+                CntlRegValue += ctl_force_itst_on
             End If
             If Measure_Method_CheckBox.Checked Then
-                CntlRegValue += 512
+                CntlRegValue += ctl_meas_method
             End If
             If Balancer_Disable_CheckBox.Checked Then
-                CntlRegValue += 1024
+                CntlRegValue += ctl_disable_balancer
             End If
 
 
@@ -380,21 +380,21 @@ Partial Public Class D3351
             ' Setting Checked raises CheckedChanged when the value actually changes. Once InitDone
             ' is set, the CheckCAPStop and CheckGPIEn handlers therefore run from inside this
             ' routine, but only update their box text while DecodingCntlReg is set.
-            If (CntlRegValue And 1) = 1 Then
+            If (CntlRegValue And strt_capesr) = strt_capesr Then
                 CheckStartCAPESR.Checked = True
                 CheckStartCAPESR.BackColor = Color.PaleGreen
             Else
                 CheckStartCAPESR.Checked = False
                 CheckStartCAPESR.BackColor = Color.LightCoral
             End If
-            If (CntlRegValue And 2) = 2 Then
+            If (CntlRegValue And GPI_en) = GPI_en Then
                 CheckGPIEn.Checked = True
                 CheckGPIEn.BackColor = Color.PaleGreen
             Else
                 CheckGPIEn.Checked = False
                 CheckGPIEn.BackColor = Color.LightCoral
             End If
-            If (CntlRegValue And 4) = 4 Then
+            If (CntlRegValue And cap_meas_stop) = cap_meas_stop Then
                 CheckCAPStop.Checked = True
                 CheckCAPStop.BackColor = Color.LightCoral
                 ' A set stop bit also clears both measurement-running flags.
@@ -404,7 +404,7 @@ Partial Public Class D3351
                 CheckCAPStop.Checked = False
                 CheckCAPStop.BackColor = Color.PaleGreen
             End If
-            If (CntlRegValue And 8) = 8 Then
+            If (CntlRegValue And cap_scale_small) = cap_scale_small Then
                 CheckCAPScale.Checked = True
                 CheckCAPScale.BackColor = Color.LightCoral
                 CheckCAPScale.Text = "SMALL"
@@ -413,7 +413,7 @@ Partial Public Class D3351
                 CheckCAPScale.BackColor = Color.PaleGreen
                 CheckCAPScale.Text = "LARGE"
             End If
-            If (CntlRegValue And 16) = 16 Then
+            If (CntlRegValue And ctl_disable_shunt) = ctl_disable_shunt Then
                 Shunt_Disable_CheckBox.Checked = True
                 Shunt_Disable_CheckBox.BackColor = Color.LightCoral
                 Shunt_Disable_CheckBox.Text = "DISABLED"
@@ -422,7 +422,7 @@ Partial Public Class D3351
                 Shunt_Disable_CheckBox.BackColor = Color.PaleGreen
                 Shunt_Disable_CheckBox.Text = "ENABLED"
             End If
-            If (CntlRegValue And 32) = 32 Then
+            If (CntlRegValue And ctl_hotswap_disable) = ctl_hotswap_disable Then
                 Hot_Swap_Disable_CheckBox.Checked = True
                 Hot_Swap_Disable_CheckBox.BackColor = Color.LightCoral
                 Hot_Swap_Disable_CheckBox.Text = "DISABLED"
@@ -431,7 +431,7 @@ Partial Public Class D3351
                 Hot_Swap_Disable_CheckBox.BackColor = Color.PaleGreen
                 Hot_Swap_Disable_CheckBox.Text = "ENABLED"
             End If
-            If (CntlRegValue And 64) = 64 Then
+            If (CntlRegValue And ctl_force_boost_off) = ctl_force_boost_off Then
                 Boost_Disable_CheckBox.Checked = True
                 Boost_Disable_CheckBox.BackColor = Color.LightCoral
                 Boost_Disable_CheckBox.Text = "DISABLED"
@@ -441,7 +441,7 @@ Partial Public Class D3351
                 Boost_Disable_CheckBox.Text = "ENABLED"
             End If
 
-            If (CntlRegValue And 128) = 128 Then
+            If (CntlRegValue And ctl_force_charger_off) = ctl_force_charger_off Then
                 Charger_Disable_CheckBox.Checked = True
                 Charger_Disable_CheckBox.BackColor = Color.LightCoral
                 Charger_Disable_CheckBox.Text = "DISABLED"
@@ -451,7 +451,7 @@ Partial Public Class D3351
                 Charger_Disable_CheckBox.Text = "ENABLED"
             End If
 
-            If (CntlRegValue And 256) = 256 Then
+            If (CntlRegValue And ctl_force_itst_on) = ctl_force_itst_on Then
                 Force_ITST_CheckBox.Checked = True
                 Force_ITST_CheckBox.BackColor = Color.LightCoral
                 Force_ITST_CheckBox.Text = "ON"
@@ -462,7 +462,7 @@ Partial Public Class D3351
             End If
 
             ' Colours are reversed for this bit: set means DEFAULT and is shown green.
-            If (CntlRegValue And 512) = 512 Then
+            If (CntlRegValue And ctl_meas_method) = ctl_meas_method Then
                 Measure_Method_CheckBox.Checked = True
                 Measure_Method_CheckBox.BackColor = Color.PaleGreen
                 Measure_Method_CheckBox.Text = "DEFAULT"
@@ -472,7 +472,7 @@ Partial Public Class D3351
                 Measure_Method_CheckBox.Text = "ALTERNATE"
             End If
 
-            If (CntlRegValue And 1024) = 1024 Then
+            If (CntlRegValue And ctl_disable_balancer) = ctl_disable_balancer Then
                 Balancer_Disable_CheckBox.Checked = True
                 Balancer_Disable_CheckBox.BackColor = Color.LightCoral
                 Balancer_Disable_CheckBox.Text = "DISABLED"
@@ -512,7 +512,7 @@ Partial Public Class D3351
                 ' Only the low byte (text characters 3-4) is compared, since bit 2 lives there.
                 ' The write is made only when the requested stop bit differs from the last
                 ' readback. Unlike the GPI handler, this one ignores CheckUpdateEN.
-                If (WriteCntlReg And 4) <> (ReadCntlReg And 4) Then
+                If (WriteCntlReg And cap_meas_stop) <> (ReadCntlReg And cap_meas_stop) Then
                     Call WriteStopButton_Click(WriteStopButton, New System.EventArgs())    'Simulate button click
                 End If
 
