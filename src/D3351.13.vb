@@ -15,10 +15,8 @@ Partial Public Class D3351
     ''' </summary>
     Private Sub IINOCValBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles IINOCValBox.KeyDown
         Dim Val2 As Double
-        Dim IINOCSet As Double
         Dim CodeInt As Double
         Dim ICHRGMax As Double
-        Dim codedifference As Double
         Try
             'Check for value of RSI = 0.  If RSNSI = 0 don't allow conversion of DAC code values.
 
@@ -205,7 +203,6 @@ Partial Public Class D3351
         Dim Val1 As Double
         Dim ICHRGUCSet As Double
         Dim ICHRGMax As Double
-        Dim ICHRGMin As Double
         Dim ICHRGUCMax As Double
         Dim ICHRGUCMin As Double
 
@@ -289,7 +286,6 @@ Partial Public Class D3351
     ''' </summary>
     Private Sub DTempColdbox_Keydown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DTempColdbox.KeyDown
         Dim Val1 As Double
-        Dim DTempSet As Double
         Dim DTempMax As Double
         Dim DTempMin As Double = -1169.0
         Dim DTemp2 As Double
@@ -358,7 +354,6 @@ Partial Public Class D3351
     ''' </summary>
     Private Sub DTempHotbox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DTempHotBox.KeyDown
         Dim Val1 As Double
-        Dim DTempSet As Double
         Dim DTempMax As Double
         Dim DTempMin As Double = -1169.0
         Dim DTemp2 As Double
@@ -422,9 +417,7 @@ Partial Public Class D3351
     ''' </summary>
     Private Sub ESRHIBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ESRHIBox.KeyDown
         Dim Val2 As Double
-        Dim Val3 As Double
         Dim ESR2 As Double
-        Dim ESR3 As Double
         Dim ESRMin As Double
         Dim ESRRatio As Double
 
@@ -514,17 +507,13 @@ Partial Public Class D3351
         Dim Val2 As Double
         Dim Cap As Double
         Dim Cap2 As Double
-        Dim CapCode As Double
         Dim CapCode2 As Double
-        Dim CapMin As Double
         Dim RMult As Double
         Dim CapMult As Double
         Dim RBalMult As Double
         Dim RextMult As Double
         Dim LoadMult As Double
         Dim Vbat As Double
-        Dim CapLsbFactor As Double
-        Dim Ziout As Double
         Dim CapError As Double
         Dim RFactor As Double
 

@@ -255,7 +255,6 @@ Partial Public Class D3351
     ''' answers "Write Success" and -1 otherwise.
     ''' </summary>
     Function WriteSMBusRegister(ByVal addr As Byte, ByVal command_code As Byte, ByVal data As UShort, ByRef port_configuration As LTC3351_reg_defs.port_configuration_t) As Integer
-        Dim addrnext As UInt16
         Dim message As String
         Dim finalstring As String
 
@@ -315,7 +314,6 @@ Partial Public Class D3351
     ''' the read address. Returns -1 until InitDone is set.
     ''' </summary>
     Function ReadSMBusRegister(ByVal addr As Byte, ByVal command_code As Byte, ByRef data As UInt16, ByRef port_configuration As LTC3351_reg_defs.port_configuration_t) As Integer
-        Dim addrnext As UInt16
         Dim message As String
         Dim finalstring As String
 

@@ -72,7 +72,6 @@ Partial Public Class D3351
         ' Writes run only after initialisation. Before that the click does nothing.
         If InitDone Then
             Me.Event_Log.Add(TellaLix.DemoBoards.DC2464A.Event_Log.Event_Code.Message, Extract_Function_Name_From_String(System.Reflection.MethodBase.GetCurrentMethod.ToString()), False)
-            Dim [ReadOnly] As Boolean = False
 
             WriteBusy = True
             Try
@@ -108,8 +107,6 @@ Partial Public Class D3351
                 ' read-back covers only read boxes that are still gold.
                 Thread.Sleep(500)
                 ReadSelectedButton_Click(ReadSelectedButton, New System.EventArgs())
-                Dim RegisterContents As String
-                RegisterContents = Microsoft.VisualBasic.Left((DC590B.strReadBuffer), 1)
 
                 ' Unlike the other write boxes, the alarm write box stays gold through the
                 ' read-back and is cleared only here.
