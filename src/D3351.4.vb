@@ -265,7 +265,7 @@ Partial Public Class D3351
             ' the R/W bit clear.
             message = message & (addr << 1).ToString("X2")
             message = message & "S"               '************************make sure no extra write is being sent
-            message = message & CByte(command_code).ToString("X2")
+            message = message & command_code.ToString("X2")
             message = message & "S"               '************************make sure no extra write is being sent
             ' SMBus words go low byte first. Example: data 1234 is sent as 34 then 12.
             message = message & CByte(data And 255).ToString("X2")
