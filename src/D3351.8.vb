@@ -455,9 +455,9 @@ Partial Public Class D3351
     ''' writes the 4-bit code to register &amp;H303 and reads it back.
     ''' </summary>
     Private Sub VCAPFB_DAC_TextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VCAPFB_DAC_TextBox.KeyDown
-        Dim vcapfb_int, maxcap As Double
-        Dim datatemp As Double = 0.6
-        maxcap = 1.21
+        Dim vcapfb_int, maxVoltage As Double
+        Dim minVoltage As Double = 0.6
+        maxVoltage = 1.21
         Dim parseVoltage As Double
 
         Try
@@ -465,13 +465,13 @@ Partial Public Class D3351
                 If Double.TryParse(VCAPFB_DAC_TextBox.Text, parseVoltage) Then
                     ' Entries within a TEXTBOX_ENDPOINT_SNAP fraction outside either end are moved
                     ' onto that end, so they pass the range test.
-                    If (parseVoltage >= (datatemp - (Math.Abs(datatemp)) * TEXTBOX_ENDPOINT_SNAP)) And (parseVoltage < datatemp) Then
-                        parseVoltage = datatemp
+                    If (parseVoltage >= (minVoltage - (Math.Abs(minVoltage)) * TEXTBOX_ENDPOINT_SNAP)) And (parseVoltage < minVoltage) Then
+                        parseVoltage = minVoltage
                     End If
-                    If (parseVoltage <= (maxcap + (maxcap * TEXTBOX_ENDPOINT_SNAP))) And (parseVoltage > maxcap) Then
-                        parseVoltage = maxcap
+                    If (parseVoltage <= (maxVoltage + (maxVoltage * TEXTBOX_ENDPOINT_SNAP))) And (parseVoltage > maxVoltage) Then
+                        parseVoltage = maxVoltage
                     End If
-                    If parseVoltage >= datatemp And parseVoltage <= maxcap Then
+                    If parseVoltage >= minVoltage And parseVoltage <= maxVoltage Then
                         WriteBusy = True
                         ' The code is taken from the box text as entered, not from the moved
                         ' value. The clamp turns anything under 0.6375 into code 0.
@@ -537,7 +537,7 @@ Partial Public Class D3351
     ''' then coded into the same 4-bit register &amp;H303.
     ''' </summary>
     Private Sub VCAPFB_TextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VCAPFB_TextBox.KeyDown
-        Dim vcapfb_int, datatemp, maxcap As Double
+        Dim vcapfb_int, minVoltage, maxVoltage As Double
         Dim parseVoltage As Double
         Try
             If (e.KeyCode = Keys.Enter) And InitDone Then
@@ -548,12 +548,12 @@ Partial Public Class D3351
                         MessageBox.Show("VCAP Resistor FB network incorrect. Please select the Resistor Change button and fix.", "Warning", MessageBoxButtons.OK)
                         Exit Sub
                     End If
-                    maxcap = Math.Round(VCAPMult * 1.2, 3)
-                    datatemp = Math.Round(VCAPMult * 0.6375, 3)
-                    ' Input is accepted from 0 up to 5 V above maxcap. Values that map outside the
-                    ' DAC range are clamped to code 0 or 15 rather than rejected. datatemp and
-                    ' maxcap are used only in the message.
-                    If (parseVoltage >= 0) And (parseVoltage <= maxcap + 5) Then
+                    maxVoltage = Math.Round(VCAPMult * 1.2, 3)
+                    minVoltage = Math.Round(VCAPMult * 0.6375, 3)
+                    ' Input is accepted from 0 up to 5 V above maxVoltage. Values that map outside the
+                    ' DAC range are clamped to code 0 or 15 rather than rejected. minVoltage and
+                    ' maxVoltage are used only in the message.
+                    If (parseVoltage >= 0) And (parseVoltage <= maxVoltage + 5) Then
                         WriteBusy = True
                         parseVoltage = parseVoltage / VCAPMult
                         vcapfb_int = parseVoltage - 0.6375
@@ -577,7 +577,7 @@ Partial Public Class D3351
                         WriteBusy = False
                         CalculateITST()
                     Else
-                        MessageBox.Show("Please enter a number between " & datatemp & "V and " & maxcap & "V", "Warning", MessageBoxButtons.OK)
+                        MessageBox.Show("Please enter a number between " & minVoltage & "V and " & maxVoltage & "V", "Warning", MessageBoxButtons.OK)
                         VCAPFB_DAC_TextBox.Text = Format(1.2, "0.0000")
                         VCAPFB_TextBox.Text = Format(VCAPMult * 1.2, MIN_VOLTAGE_FORMAT)
                     End If
@@ -616,9 +616,9 @@ Partial Public Class D3351
     ''' four-hex-digit code to register &amp;HF05, then reads it back.
     ''' </summary>
     Private Sub VSHUNTBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VSHUNTBox.KeyDown
-        Dim int_val, maxcap As Double
-        Dim datatemp As Double = -6.0127
-        maxcap = 6.0127
+        Dim int_val, maxVoltage As Double
+        Dim minVoltage As Double = -6.0127
+        maxVoltage = 6.0127
         Dim parseVoltage As Double
 
         Try
@@ -626,13 +626,13 @@ Partial Public Class D3351
                 If Double.TryParse(VSHUNTBox.Text, parseVoltage) Then
                     ' Entries within a TEXTBOX_ENDPOINT_SNAP fraction outside either end are moved
                     ' onto that end.
-                    If (parseVoltage >= (datatemp - (Math.Abs(datatemp)) * TEXTBOX_ENDPOINT_SNAP)) And (parseVoltage < datatemp) Then
-                        parseVoltage = datatemp
+                    If (parseVoltage >= (minVoltage - (Math.Abs(minVoltage)) * TEXTBOX_ENDPOINT_SNAP)) And (parseVoltage < minVoltage) Then
+                        parseVoltage = minVoltage
                     End If
-                    If (parseVoltage <= (maxcap + (maxcap * TEXTBOX_ENDPOINT_SNAP))) And (parseVoltage > maxcap) Then
-                        parseVoltage = maxcap
+                    If (parseVoltage <= (maxVoltage + (maxVoltage * TEXTBOX_ENDPOINT_SNAP))) And (parseVoltage > maxVoltage) Then
+                        parseVoltage = maxVoltage
                     End If
-                    If parseVoltage >= datatemp And parseVoltage <= maxcap Then
+                    If parseVoltage >= minVoltage And parseVoltage <= maxVoltage Then
                         WriteBusy = True
                         int_val = parseVoltage
                         ' Example: 1.0 V / 0.0001828 = 5470.6, rounded to 5471. That is shown back
