@@ -438,19 +438,19 @@ Partial Public Class D3351
                         val = val * 0.0001828
 
                         CAPUVBox.Text = Format(val, "0.0000")
-                        Dim pec_string As String
+                        Dim hex_string As String
                         ' Hex gives no leading zeros, so this pads to four digits; 5470 gives
                         ' "155E".
                         If (val_int > 4095) Then
-                            pec_string = Hex(val_int)
+                            hex_string = Hex(val_int)
                         ElseIf (val_int > 255) Then
-                            pec_string = "0" & Hex(val_int)
+                            hex_string = "0" & Hex(val_int)
                         ElseIf (val_int > 15) Then
-                            pec_string = "00" & Hex(val_int)
+                            hex_string = "00" & Hex(val_int)
                         Else
-                            pec_string = "000" & Hex(val_int)
+                            hex_string = "000" & Hex(val_int)
                         End If
-                        CAPUVWriteBox.Text = pec_string
+                        CAPUVWriteBox.Text = hex_string
                     Else
                         ' The text is reset to 0.0000, but CAPUVWriteBox keeps whatever it held
                         ' before.
@@ -513,17 +513,17 @@ Partial Public Class D3351
                         val = val * 0.0001828
 
                         CAPOVBox.Text = Format(val, "0.0000")
-                        Dim pec_string As String
+                        Dim hex_string As String
                         If (val_int > 4095) Then
-                            pec_string = Hex(val_int)
+                            hex_string = Hex(val_int)
                         ElseIf (val_int > 255) Then
-                            pec_string = "0" & Hex(val_int)
+                            hex_string = "0" & Hex(val_int)
                         ElseIf (val_int > 15) Then
-                            pec_string = "00" & Hex(val_int)
+                            hex_string = "00" & Hex(val_int)
                         Else
-                            pec_string = "000" & Hex(val_int)
+                            hex_string = "000" & Hex(val_int)
                         End If
-                        CAPOVWriteBox.Text = pec_string
+                        CAPOVWriteBox.Text = hex_string
                     Else
                         MessageBox.Show("Please enter a number between -6.0127 and 6.0127", "Warning", MessageBoxButtons.OK)
                         CAPOVBox.Text = "0.0000"
