@@ -186,6 +186,7 @@ Partial Public Class D3351
                         ' VIN uses the same step as VOUT. Example: 12 / 0.00219 = 5479.45, which
                         ' rounds to 5479 (hex 1567) and is echoed as 11.9990.
                         Value = Round(Value / VINVOUTLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -251,6 +252,7 @@ Partial Public Class D3351
                     If G >= Min And G <= Max Then
                         Value = G
                         Value = Round(Value / VINVOUTLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -315,6 +317,7 @@ Partial Public Class D3351
                         ' Example: 20 / 0.00146 = 13698.63, which rounds to 13699 (hex 3583) and
                         ' is echoed as 20.0005 (13699 * 0.00146 = 20.00054).
                         Value = Round(Value / VCAPLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -379,6 +382,7 @@ Partial Public Class D3351
                     If G >= Min And G <= Max Then
                         Value = G
                         Value = Round(Value / VCAPLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -442,6 +446,7 @@ Partial Public Class D3351
                         ' This divides in one step; it gives the same count as the two-step form
                         ' in the VIN handlers.
                         Value = Round(G / VINVOUTLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value
@@ -503,6 +508,7 @@ Partial Public Class D3351
                     End If
                     If G >= Min And G <= Max Then
                         Value = Round(G / VINVOUTLSB, 0)
+                        Value = Math.Max(-32768.0, Math.Min(32767.0, Value))
                         G = Value
                         If Value < 0 Then
                             Value = 65536.0# + Value

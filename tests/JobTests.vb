@@ -163,6 +163,11 @@ Public Class JobTests
             ' 6 V is past the largest code, 32767 x 0.0001828 V, and takes that code
             w.Enter("CAPUVBox", "6")
             Assert.Equal("7FFF", w.Box("CAPUVWriteBox").Text)
+            w.Enter("GPIUVBox", "6")
+            Assert.Equal("7FFF", w.Box("GPIUVWriteBox").Text)
+            ' 72 V is inside the VIN range but past 32767 x 0.00219 V
+            w.Enter("VINOVBox", "72")
+            Assert.Equal("7FFF", w.Box("VINOVWriteBox").Text)
             w.Box("VINUVBox").Text = "3"
             w.Click("cmdACancel")
             Assert.Equal("11.9990", w.Box("VINUVBox").Text)
